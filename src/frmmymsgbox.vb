@@ -16,6 +16,25 @@ Public Class frmMyMsgBox
         DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
+    ''' <summary>
+    ''' Load is raised on every ShowDialog, so the links of the previous answer are removed first.
+    ''' </summary>
+    Private Sub frmMyMsgBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If OK = 1 Then lblSpravne.Text = Spravne Else lblSpravne.Text = Spatne
+        tbAnswer.Text = Doplnek
+
+        For i As Integer = 1 To m_ControlCount
+            Controls.RemoveByKey("b" & i.ToString)
+        Next
+        m_ControlCount = 0
+        Znaky()
+        If Odkaz = "" Then Exit Sub
+        For Each Cast As String In Odkaz.Split(";"c)
+            m_ControlCount += 1
+            btnAddLinkLabel(Cast, m_ControlCount)
+        Next
+    End Sub
+
     Private Sub btnAddLinkLabel(ByVal Desc As String, ByVal i As Integer)
         Dim oToolStripItem As New LinkLabel()
 
