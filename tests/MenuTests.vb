@@ -34,7 +34,7 @@ Public Class MenuTests
                      Dim Main = Quiz.Choose("Kdo_to_byl.bq")
                      Quiz.Act(Main, Sub() Main.OProgramuToolStripMenuItem.PerformClick())
                      Dim About = Quiz.WaitFor(Of frmAbout)()
-                     Assert.Equal({"Bible Quiz", "Verze 2.0 Beta"}, Quiz.Read(About, Function() {About.lblTitle.Text, About.lblVersion.Text}))
+                     Quiz.WaitUntil(Function() Quiz.Read(About, Function() About.lblTitle.Text = "Bible Quiz" AndAlso About.lblVersion.Text = "Verze 2.0 Beta"), "the title")
                      For Each Link In {About.llURL, About.llMail}
                          Quiz.Raise(Link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Link.Links(0)))
                      Next

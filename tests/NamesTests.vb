@@ -20,7 +20,7 @@ Public Class NamesTests
                      Dim Titles = {"Bible kralická", "Bible ekumenická", "Kdo je kdo v Bibli.", "Biblický slovník.",
                                    "O Novém zákoně.", "Starý zákon mluví.", "Biblické otázky.", "Biblické hádanky."}
                      Dim Rtb = Literatura.rtbLiter
-                     Assert.All(Titles, Sub(T) Assert.True(Quiz.Read(Rtb, Function() Rtb.Find(T) >= 0 AndAlso Rtb.SelectionFont.Italic), T))
+                     Quiz.WaitUntil(Function() Titles.All(Function(T) Quiz.Read(Rtb, Function() Rtb.Find(T) >= 0 AndAlso Rtb.SelectionFont.Italic)), "the titles in italics")
                      Quiz.Close(Literatura)
                      Quiz.Close(EkuKra)
 

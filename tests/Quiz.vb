@@ -130,7 +130,11 @@ Public Class Quiz
                       Return Box IsNot Nothing
                   End Function, "a message box")
         Dim Text As String = Box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)
-        Dim Target As Button = Read(Box, Function() Box.Controls.OfType(Of Button).First(Function(B) B.Text = Button))
+        Dim Target As Button = Nothing
+        WaitUntil(Function()
+                      Target = Read(Box, Function() Box.Controls.OfType(Of Button).FirstOrDefault(Function(B) B.Text = Button))
+                      Return Target IsNot Nothing
+                  End Function, "the button " & Button)
         Act(Box, Sub() Target.PerformClick())
         WaitUntil(Function() Not Box.Visible, "the message box to close")
         Return Text
@@ -160,6 +164,7 @@ Public Class Quiz
     ''' <summary>Selects FileName in the question picker, if given, and presses OK.</summary>
     Public Shared Sub Pick(ByVal FileName As String)
         Dim Picker As frmMyOpenFileDialog = WaitFor(Of frmMyOpenFileDialog)()
+        If FileName IsNot Nothing Then WaitUntil(Function() Read(Picker, Function() Picker.lvDirFiles.FindItemWithText(FileName)) IsNot Nothing, FileName)
         Act(Picker, Sub()
                         If FileName IsNot Nothing Then Picker.lvDirFiles.FindItemWithText(FileName).Selected = True
                         Picker.btnOK.PerformClick()
@@ -175,14 +180,16 @@ Public Class Quiz
         Return Main
     End Function
 
-    ''' <summary>Checks answer Index (0 for a) and presses OK; returns the answer dialog.</summary>
+    ''' <summary>Checks answer Index (0 for a) and presses OK; returns the answer dialog once it shows the question's Doplnek.</summary>
     Public Shared Function Reply(ByVal Main As frmMainMDI, ByVal Index As Integer) As frmMyMsgBox
         Act(Main, Sub()
                       Dim Buttons As RadioButton() = {Main.RBtn1, Main.RBtn2, Main.RBtn3, Main.RBtn4, Main.Rbtn5}
                       Buttons(Index).Checked = True
                       Main.btnOK.PerformClick()
                   End Sub)
-        Return WaitFor(Of frmMyMsgBox)()
+        Dim Box As frmMyMsgBox = WaitFor(Of frmMyMsgBox)()
+        WaitUntil(Function() Read(Box, Function() Box.tbAnswer.Text = Main.Doplnek), "the answer's text")
+        Return Box
     End Function
 
     ''' <summary>Presses the OK button of a dialog and waits until it is closed.</summary>

@@ -36,7 +36,7 @@ Public Class SettingTests
                      For Each Button In {"btnCancel", "btnOK"}
                          Quiz.Act(Main, Sub() Main.CestyToolStripMenuItem.PerformClick())
                          Setting = Quiz.WaitFor(Of frmSetting)()
-                         Assert.Equal("/usr/local/share/bible/", Quiz.Read(Setting, Function() Setting.tbBiblePath.Text))
+                         Quiz.WaitUntil(Function() Quiz.Read(Setting, Function() Setting.tbBiblePath.Text) = "/usr/local/share/bible/", "the stored folder")
                          Quiz.Act(Setting, Sub()
                                                Setting.tbBiblePath.Text = "/srv/bible2/"
                                                CType(Setting.Controls(Button), Button).PerformClick()

@@ -1,10 +1,9 @@
 Namespace My
 
-    'NOTE: This file is auto-generated; do not modify it directly. To make changes,
-    ' or if you encounter build errors in this file, go to the Project Designer
-    ' (go to Project Properties or double-click the My Project node in
-    ' Solution Explorer), and make changes on the Application tab.
-    '
+    ''' <summary>
+    ''' The designer half of My.MyApplication: the compiler's Sub Main runs it, and frmMainMDI is the
+    ''' main form.
+    ''' </summary>
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
