@@ -22,9 +22,9 @@ Public Class Quiz
 
     ''' <summary>
     ''' Copies sample/ into a new folder, lets Prepare add to it, starts the program there with
-    ''' stubs/ on PATH and Script beside it, and returns the folder once the program has ended.
+    ''' stubs/ on PATH and Script beside it, and returns once the program has ended.
     ''' </summary>
-    Public Shared Function Run(ByVal Script As Action, Optional ByVal Prepare As Action(Of String) = Nothing) As String
+    Public Shared Sub Run(ByVal Script As Action, Optional ByVal Prepare As Action(Of String) = Nothing)
         Dim Folder As String = Path.Combine(Path.GetTempPath(), "quiz-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(Folder)
         For Each F As String In Directory.GetFiles(Path.Combine(Repo, "sample"))
@@ -68,8 +68,7 @@ Public Class Quiz
         Driver.Ended = True
         Dim Result As String = If(Driver.Failure, Crash)
         If Result IsNot Nothing Then Throw New Xunit.Sdk.XunitException(Result)
-        Return Folder
-    End Function
+    End Sub
 
     Private Sub Start(ByVal Script As Action)
         Dim T As New Thread(Sub()

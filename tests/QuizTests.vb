@@ -21,9 +21,8 @@ Public Class QuizTests
             Assert.Equal(Sample(Id), Quiz.Read(Main, Function() Main.TextBox1.Text))
             Dim Box As frmMyMsgBox = Quiz.Reply(Main, If(Id = 4, 1, RightAnswer(Id)))
             Quiz.Close(Box)
-            If Answered < 4 Then
-                Quiz.WaitUntil(Function() Quiz.Read(Main, Function() Main.ToolStripStatusLabel3.Text) = "Celkem: " & Answered & " z 4", "the count")
-            End If
+            Dim Celkem As String = "Celkem: " & Answered & " z 4"
+            If Answered < 4 Then Quiz.WaitUntil(Function() Quiz.Read(Main, Function() Main.ToolStripStatusLabel3.Text) = Celkem, Celkem)
         Next
         Assert.Equal("Gratuluji Vám, vše bylo zodpovězeno!", Quiz.Answer("OK"))
         Assert.Equal("Zodpovězeno dobře:   3" & vbCrLf & "Zodpovězeno špatně:  1" & vbCrLf & "Celkem zodpovězeno: 4", Quiz.Answer("OK"))
