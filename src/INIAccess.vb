@@ -21,8 +21,8 @@ Module INIAccess
     ''' </summary>
     Public Sub INIWrite(ByVal INIPath As String, ByVal SectionName As String, ByVal KeyName As String, ByVal TheValue As String)
         Dim Lines As New List(Of String)(ReadLines(INIPath))
-        Dim KonecSekce As Integer = -1
-        Dim Radek As Integer = FindKey(Lines.ToArray, SectionName, KeyName, KonecSekce)
+        Dim KonecSekce As Integer
+        Dim Radek As Integer = FindKey(Lines, SectionName, KeyName, KonecSekce)
         If Radek >= 0 Then
             Lines(Radek) = KeyName & "=" & TheValue
         Else
@@ -44,10 +44,10 @@ Module INIAccess
     ''' The index of the key's line, or -1. KonecSekce gets the index after the section's last
     ''' non-empty line, or -1 when there is no such section.
     ''' </summary>
-    Private Function FindKey(ByVal Lines As String(), ByVal SectionName As String, ByVal KeyName As String, ByRef KonecSekce As Integer) As Integer
+    Private Function FindKey(ByVal Lines As IList(Of String), ByVal SectionName As String, ByVal KeyName As String, ByRef KonecSekce As Integer) As Integer
         Dim Sekce As String = ""
         KonecSekce = -1
-        For i As Integer = 0 To Lines.Length - 1
+        For i As Integer = 0 To Lines.Count - 1
             Dim Radek As String = Lines(i).Trim
             If Radek.StartsWith("[") AndAlso Radek.EndsWith("]") Then
                 Sekce = Radek.Substring(1, Radek.Length - 2).Trim
