@@ -45,6 +45,7 @@ Partial Class frmAbout
         '
         'llURL
         '
+        Me.llURL.AutoSize = True
         Me.llURL.Location = New System.Drawing.Point(12, 72)
         Me.llURL.Name = "llURL"
         Me.llURL.Size = New System.Drawing.Size(296, 20)
@@ -54,6 +55,7 @@ Partial Class frmAbout
         '
         'llMail
         '
+        Me.llMail.AutoSize = True
         Me.llMail.Location = New System.Drawing.Point(12, 96)
         Me.llMail.Name = "llMail"
         Me.llMail.Size = New System.Drawing.Size(296, 20)
@@ -75,6 +77,7 @@ Partial Class frmAbout
         Me.AcceptButton = Me.btnOK
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoSize = True
         Me.ClientSize = New System.Drawing.Size(320, 160)
         Me.Controls.Add(Me.btnOK)
         Me.Controls.Add(Me.llMail)
