@@ -39,6 +39,7 @@ Public Class frmLiteratura
         rtb.SelectionStart = rtb.Find(findText)
         Dim italicFont As Font = New Font(rtb.Font, FontStyle.Italic)
         rtb.SelectionFont = italicFont
+        italicFont.Dispose()
     End Sub
 
  

@@ -114,6 +114,8 @@ Public Class frmMainMDI
                     MsgBox("Chyba v datech, nespravny pocet polozek v souboru: " & vbCrLf & File & vbCrLf & _
                            "na radku: " & Lines + 1, MsgBoxStyle.Critical)
                     Me.Close()
+                    FileClose(filenum)
+                    Exit Sub
                 End If
                 Lines = Lines + 1
             Loop
@@ -461,6 +463,7 @@ Public Class frmMainMDI
             Case Else
                 MsgBox("Chyba v datech. Je zadana jina odpoved nez a, b, c, d, e. Končím...", MsgBoxStyle.Critical)
                 Me.Close()
+                Exit Sub
         End Select
         showStatusBar()
 
@@ -617,6 +620,7 @@ Public Class frmMainMDI
             DescFile = Path.GetFileNameWithoutExtension(File) & ".txt"
             Dim reader As TextReader = New StreamReader(DescFile, System.Text.Encoding.Default)
             MsgBox(reader.ReadToEnd, MsgBoxStyle.Information, Me.Text)
+            reader.Close()
         Catch
             MsgBox("Soubor s detailním popisem otázek" & DescFile & " nebyl nalezen.", MsgBoxStyle.Exclamation, Me.Text)
         End Try

@@ -93,10 +93,11 @@ Public Class frmMyOpenFileDialog
             Dim strFilename As String = ""
             Try
                 ' The description has the same base name with ".txt", e.g. "Kdo.dat" gives
-                ' "Kdo.txt". The path is relative, so it resolves against the current directory.
+                ' "Kdo.txt", looked up in StartDir beside the listed file.
                 strFilename = System.IO.Path.GetFileNameWithoutExtension(Me.lvDirFiles.SelectedItems(0).Text) & ".txt"
-                MyStreamReader = New System.IO.StreamReader(strFilename, System.Text.Encoding.Default)
+                MyStreamReader = New System.IO.StreamReader(System.IO.Path.Combine(Me.StartDir, strFilename), System.Text.Encoding.Default)
                 Me.tbDesc.Text = MyStreamReader.ReadToEnd()
+                MyStreamReader.Close()
             Catch
                 Me.tbDesc.Text = "Soubor s detailním popisem otázek " & strFilename & " nebyl nalezen."
             End Try

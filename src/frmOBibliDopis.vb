@@ -53,4 +53,9 @@ Handles WebBrowser1.DocumentCompleted
         ' The href is passed as the argument to a separate Internet Explorer process.
         Process.Start("iexplore", l)
     End Sub
+
+    Private Sub WebBrowser1_NewWindow(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles WebBrowser1.NewWindow
+        ' The started process opens the link, so the control's own new window is cancelled.
+        e.Cancel = True
+    End Sub
 End Class

@@ -675,6 +675,13 @@ Public Class frmOBiblihtml
         ' Same launch as LinkClicked1, with the same behaviour when iexplore cannot be started.
         System.Diagnostics.Process.Start("iexplore", LinkTarget)
     End Sub
+    ''' <summary>
+    ''' The started process opens the link, so the new window that the anchors' target asks for
+    ''' is cancelled in both panes.
+    ''' </summary>
+    Private Sub WebBrowser_NewWindow(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles WebBrowser1.NewWindow, WebBrowser2.NewWindow
+        e.Cancel = True
+    End Sub
 
     ''' <summary>
     ''' Turns a book abbreviation into the stem of its page file name by swapping the accented

@@ -5,8 +5,9 @@ Public Class DataErrorTests
         Quiz.Run(Sub()
                      Quiz.Pick("Chybna.bx")
                      Assert.Equal("Chyba v datech, nespravny pocet polozek v souboru: " & vbCrLf & "Chybna.bx" & vbCrLf & "na radku: 2", Quiz.Answer("OK"))
+                     Quiz.WaitUntil(Function() Application.OpenForms.Count = 0, "the program to end")
                  End Sub,
-                 Sub(Folder) Quiz.Questions(Folder, "Chybna.bx", "1|Otázka?|Ano|Ne||||a||||||||||||", "2|Otázka?|Ano|Ne||||a|||||||||||"))
+                 Sub(Folder) Quiz.Questions(Folder, "Chybna.bx", "1|Otázka?|Ano|Ne||||a||||||||||||", "2|Otázka?|Ano|Ne||||a|||||||||||", "3|Otázka?|Ano|Ne||||a|||||||||||||"))
     End Sub
 
     <Fact>
@@ -15,8 +16,9 @@ Public Class DataErrorTests
                      Dim Main = Quiz.Choose("Pismeno.bx")
                      Quiz.Act(Main, Sub() Main.btnOK.PerformClick())
                      Assert.Equal("Chyba v datech. Je zadana jina odpoved nez a, b, c, d, e. Končím...", Quiz.Answer("OK"))
+                     Quiz.WaitUntil(Function() Application.OpenForms.Count = 0, "the program to end")
                  End Sub,
-                 Sub(Folder) Quiz.Questions(Folder, "Pismeno.bx", "1|Otázka?|Ano|Ne||||f||||||||||||", "2|Otázka?|Ano|Ne||||F||||||||||||"))
+                 Sub(Folder) Quiz.Questions(Folder, "Pismeno.bx", "1|Otázka?|Ano|Ne||||F||||||||||||"))
     End Sub
 
     <Fact>
