@@ -31,60 +31,60 @@ Public Class frmMyMsgBox
         If Odkaz = "" Then Exit Sub
         For Each Cast As String In Odkaz.Split(";"c)
             m_ControlCount += 1
-            btnAddLinkLabel(Cast, m_ControlCount)
+            AddLinkLabel(Cast, m_ControlCount)
         Next
     End Sub
 
-    Private Sub btnAddLinkLabel(ByVal Desc As String, ByVal i As Integer)
-        Dim oToolStripItem As New LinkLabel()
+    Private Sub AddLinkLabel(ByVal Desc As String, ByVal i As Integer)
+        Dim oLinkLabel As New LinkLabel()
 
-        oToolStripItem.Name = "b" & i.ToString
-        oToolStripItem.Text = Desc
-        oToolStripItem.Tag = Desc
+        oLinkLabel.Name = "b" & i.ToString
+        oLinkLabel.Text = Desc
+        oLinkLabel.Tag = Desc
 
 
-        oToolStripItem.Height = llbl0.Height
-        oToolStripItem.Font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(238, Byte))
+        oLinkLabel.Height = llbl0.Height
+        oLinkLabel.Font = New Font("Microsoft Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point, CType(238, Byte))
 
         ' Links stack below tbAnswer one llbl0 height apart, with i = 1 directly under it. With Y
         ' = 54, height 23 and a row of 13, link 1 sits at Y = 77 and link 2 at Y = 90.
-        oToolStripItem.Location = New Point(tbAnswer.Location.X - 1, tbAnswer.Location.Y + tbAnswer.Height + (i - 1) * llbl0.Height)
+        oLinkLabel.Location = New Point(tbAnswer.Location.X - 1, tbAnswer.Location.Y + tbAnswer.Height + (i - 1) * llbl0.Height)
 
-        AddHandler oToolStripItem.Click, AddressOf myLinkLabelHandler_Click
-        AddHandler oToolStripItem.DoubleClick, AddressOf myLinkLabelHandler_DoubleClick
-        Controls.Add(oToolStripItem)
-        oToolStripItem.BringToFront()
+        AddHandler oLinkLabel.Click, AddressOf myLinkLabelHandler_Click
+        AddHandler oLinkLabel.DoubleClick, AddressOf myLinkLabelHandler_DoubleClick
+        Controls.Add(oLinkLabel)
+        oLinkLabel.BringToFront()
     End Sub
     Private Sub myLinkLabelHandler_Click(ByVal sender As Object, ByVal e As System.EventArgs)
 
         If TypeOf (sender) Is LinkLabel Then
 
 
-            Dim AppDesc As String()
+            Dim Rozsah As String()
 
 
             ' Only the text before the first hyphen is used, so a range such as "Gn 1,1-5" opens
             ' its first verse.
-            AppDesc = sender.Tag.Split(New Char() {"-"c})
+            Rozsah = sender.Tag.Split(New Char() {"-"c})
             ' A book, chapter and verse become a page and anchor, so "Gn 3,15" becomes
             ' "Gn3.htm#15". A missing verse or chapter defaults to 1, and any other text passes
             ' through unchanged.
-            If System.Text.RegularExpressions.Regex.IsMatch(AppDesc(0), "^\d?([a-zA-Z])([a-zA-Z])?([a-zA-Z])?\s\d\d?\d?,\d\d?\d?$") Then
-                AppDesc(0) = AppDesc(0).Replace(" ", "")
-                AppDesc(0) = AppDesc(0).Replace(",", ".htm#")
-            ElseIf System.Text.RegularExpressions.Regex.IsMatch(AppDesc(0), "^\d?([a-zA-Z])([a-zA-Z])?([a-zA-Z])?\s\d\d?\d?$") Then
-                AppDesc(0) = AppDesc(0) & ",1"
-                AppDesc(0) = AppDesc(0).Replace(" ", "")
-                AppDesc(0) = AppDesc(0).Replace(",", ".htm#")
-            ElseIf System.Text.RegularExpressions.Regex.IsMatch(AppDesc(0), "^\d?([a-zA-Z])([a-zA-Z])?([a-zA-Z])?$") Then
-                AppDesc(0) = AppDesc(0) & " 1,1"
-                AppDesc(0) = AppDesc(0).Replace(" ", "")
-                AppDesc(0) = AppDesc(0).Replace(",", ".htm#")
+            If System.Text.RegularExpressions.Regex.IsMatch(Rozsah(0), "^\d?([a-zA-Z])([a-zA-Z])?([a-zA-Z])?\s\d\d?\d?,\d\d?\d?$") Then
+                Rozsah(0) = Rozsah(0).Replace(" ", "")
+                Rozsah(0) = Rozsah(0).Replace(",", ".htm#")
+            ElseIf System.Text.RegularExpressions.Regex.IsMatch(Rozsah(0), "^\d?([a-zA-Z])([a-zA-Z])?([a-zA-Z])?\s\d\d?\d?$") Then
+                Rozsah(0) = Rozsah(0) & ",1"
+                Rozsah(0) = Rozsah(0).Replace(" ", "")
+                Rozsah(0) = Rozsah(0).Replace(",", ".htm#")
+            ElseIf System.Text.RegularExpressions.Regex.IsMatch(Rozsah(0), "^\d?([a-zA-Z])([a-zA-Z])?([a-zA-Z])?$") Then
+                Rozsah(0) = Rozsah(0) & " 1,1"
+                Rozsah(0) = Rozsah(0).Replace(" ", "")
+                Rozsah(0) = Rozsah(0).Replace(",", ".htm#")
             Else
 
             End If
             ' BiblePath is joined without a separator, so it must already end in one.
-            Process.Start("iexplore", frmMainMDI.BiblePath & AppDesc(0))
+            Process.Start("iexplore", frmMainMDI.BiblePath & Rozsah(0))
         End If
 
 
