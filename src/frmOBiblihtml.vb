@@ -632,10 +632,10 @@ Public Class frmOBiblihtml
         ' Every anchor in the Old Testament table gets the same handler. The handler works out
         ' which link was clicked from the document's active element, not from the element it was
         ' attached to.
-        For Each handleClick As HtmlElement In WebBrowser1.Document.Links
+        For Each link As HtmlElement In WebBrowser1.Document.Links
             ' AttachEventHandler hooks the DOM onclick event of this one anchor. If this event
             ' runs again, another copy of the same handler is added.
-            handleClick.AttachEventHandler("onclick", AddressOf LinkClicked1)
+            link.AttachEventHandler("onclick", AddressOf LinkClicked1)
         Next
     End Sub
     ''' <summary>
@@ -644,8 +644,8 @@ Public Class frmOBiblihtml
     ''' </summary>
     Private Sub WebBrowser2_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser2.DocumentCompleted
         ' Every anchor in the New Testament table is hooked to LinkClicked2.
-        For Each handleClick As HtmlElement In WebBrowser2.Document.Links
-            handleClick.AttachEventHandler("onclick", AddressOf LinkClicked2)
+        For Each link As HtmlElement In WebBrowser2.Document.Links
+            link.AttachEventHandler("onclick", AddressOf LinkClicked2)
         Next
     End Sub
     ''' <summary>
@@ -657,9 +657,9 @@ Public Class frmOBiblihtml
         ' If focus is not on an anchor, for example if the click reached the handler without
         ' moving focus, ActiveElement is some other element, and its href attribute is whatever
         ' that element carries.
-        Dim LC As HtmlElement = WebBrowser1.Document.ActiveElement
+        Dim link As HtmlElement = WebBrowser1.Document.ActiveElement
         ' The href holds BiblePath & Pila(abbreviation) & "1.htm", as built in Load.
-        Dim LinkTarget As String = LC.GetAttribute("href")
+        Dim LinkTarget As String = link.GetAttribute("href")
         ' Starts a separate iexplore process with the link as its only argument. If iexplore
         ' cannot be found or started, Process.Start throws, and nothing in this method catches it.
         System.Diagnostics.Process.Start("iexplore", LinkTarget)
@@ -670,8 +670,8 @@ Public Class frmOBiblihtml
     Private Sub LinkClicked2(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The active element must belong to WebBrowser2's document. Reading WebBrowser1 here would
         ' return the other pane's focus.
-        Dim LC As HtmlElement = WebBrowser2.Document.ActiveElement
-        Dim LinkTarget As String = LC.GetAttribute("href")
+        Dim link As HtmlElement = WebBrowser2.Document.ActiveElement
+        Dim LinkTarget As String = link.GetAttribute("href")
         ' Same launch as LinkClicked1, with the same behaviour when iexplore cannot be started.
         System.Diagnostics.Process.Start("iexplore", LinkTarget)
     End Sub
