@@ -495,7 +495,7 @@ Public Class frmMainMDI
     '--------------------------------------------------
     ' Funkce na sifrovaní/desifrovaní souboru
     '--------------------------------------------------
-    Private Function EasyCrypt2(ByVal Text_Renamed As String, ByVal Smer As String)
+    Private Function EasyCrypt2(ByVal Retezec As String, ByVal Smer As String)
         Dim J As Integer, I As Integer
         Dim Key As String
         Const Mez As Integer = 50
@@ -503,25 +503,25 @@ Public Class frmMainMDI
         Key = "3124321423124321423214232144123214123214123214123214"
         J = 0
 
-        For I = 1 To Len(Text_Renamed)
+        For I = 1 To Len(Retezec)
             J = J + 1
 
             If Smer = "crypt" Then
                 ' The one-character string from Key becomes a number through late binding because
                 ' R is Object.
-                R = Asc(Mid(Text_Renamed, I, 1)) - Mid(Key, J, 1)
+                R = Asc(Mid(Retezec, I, 1)) - Mid(Key, J, 1)
             Else
-                R = Asc(Mid(Text_Renamed, I, 1)) + Mid(Key, J, 1)
+                R = Asc(Mid(Retezec, I, 1)) + Mid(Key, J, 1)
             End If
 
             ' The Mid statement replaces the character in place, so the text keeps its length.
-            Mid(Text_Renamed, I, 1) = Chr(R)
+            Mid(Retezec, I, 1) = Chr(R)
             ' The key position starts again after 50 characters, so character 51 uses the same
             ' digit as character 1. Only the first 50 key digits are used.
             If J = Mez Then J = 0
         Next I
 
-        Return (Text_Renamed)
+        Return (Retezec)
 
     End Function
 
