@@ -23,7 +23,7 @@ Public Class frmMyOpenFileDialog
     End Sub
 
     Private Sub frmMyOpenFileDialog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim dir As System.IO.FileInfo()
+        Dim files As System.IO.FileInfo()
         Dim di As System.IO.DirectoryInfo
         Dim fi As System.IO.FileInfo
         Dim lvi As ListViewItem
@@ -44,9 +44,9 @@ Public Class frmMyOpenFileDialog
 
         di = New System.IO.DirectoryInfo(Me.StartDir)
         ' A StartDir that does not exist throws out of Load.
-        dir = di.GetFiles(Me.Filter)
+        files = di.GetFiles(Me.Filter)
 
-        For Each fi In dir 'Each Creating the file listview.
+        For Each fi In files 'Each Creating the file listview.
             lvi = lvDirFiles.Items.Add(System.IO.Path.GetFileName(fi.FullName), 3)
 
             ' Upper-casing both sides makes Like match case-insensitively. The first pattern that
