@@ -144,8 +144,20 @@ Public Class Quiz
         F.BeginInvoke(Action)
     End Sub
 
+    ''' <summary>
+    ''' Runs Fn on the form's thread. Under Mono that can happen while a dialog is still being
+    ''' shown and a text box's document is half built; such a read is tried again.
+    ''' </summary>
     Public Shared Function Read(Of R)(ByVal F As Control, ByVal Fn As Func(Of R)) As R
-        Return F.Invoke(Fn)
+        Dim Attempt As Integer = 0
+        Do
+            Try
+                Return F.Invoke(Fn)
+            Catch ex As TargetInvocationException When TypeOf ex.InnerException Is NullReferenceException AndAlso Attempt < 20
+                Attempt += 1
+                Thread.Sleep(100)
+            End Try
+        Loop
     End Function
 
     ''' <summary>Raises a protected On... event method, as a user's click on the control does.</summary>
